@@ -58,5 +58,8 @@ Module ModuleInitialize
 
         ' Called only after DialogTitle is complete.
         StartParameterAcquisition(MethodName)
+
+        ' The start message goes to the log once the switches are read, so /LogOut records it.
+        LogOut(MethodName, CallModule & "  Start  " & DialogTitle & "  " & CommandLineArgumentAll)
     End Sub
 End Module

@@ -95,7 +95,7 @@ Partial Public Class FormMain
         ' 戻り、システム向け  ：  ExcelInstallFlag ＝ False  ≒ Excel 未インストール時
         '                         〇  ＝ True     ≒ OK、Excel 正しくインストールされている
         ' 
-        If System.Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+        If My.Computer.Registry.ClassesRoot.OpenSubKey("Excel.Application") Is Nothing Then
             ' 取得できないとき (Excel をインストールしていないとき) の処理
         Else
             ' 取得できたとき (Excel をインストールしているとき) の処理
@@ -150,7 +150,7 @@ Partial Public Class FormMain
         ' 戻り、システム向け  ：  ExcelInstallFlag ＝ False  ≒ Excel 未インストール時
         '                         〇  ＝ True     ≒ OK、Excel 正しくインストールされている
         ' 
-        If System.Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+        If My.Computer.Registry.ClassesRoot.OpenSubKey("Excel.Application") Is Nothing Then
             ' 取得できないとき (Excel をインストールしていないとき) の処理
         Else
             ' 取得できたとき (Excel をインストールしているとき) の処理
@@ -403,9 +403,9 @@ Partial Public Class FormMain
         ' Focus goes to the Close button.
         ButtonClose.Select()
 
-        ' Both delay timers start only when the start delay is on, after every control has been
-        ' filled.
-        If StartDelayFlag Then
+        ' Both timers start after every control has been filled, so the start-up pass runs once the
+        ' window is shown. While the settings form shown at start is open, they wait for its ReStart.
+        If Not FormSettingShowFlag Then
             TimerStartDelay.Enabled = True
             TimerDelayCount.Enabled = True
         End If

@@ -72,6 +72,9 @@ Module ModuleInitialize
         '   第一引数にはプログラムの実行パスが入る。
         StartParameterAcquisition(CallerName)
 
+        ' The start message goes to the log once the switches are read, so /LogOut records it.
+        LogOut(CallerName, CallModule & "  Start  " & DialogTitle & "  " & CommandLineArgumentAll)
+
     End Sub
 
 End Module
