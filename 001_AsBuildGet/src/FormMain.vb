@@ -52,15 +52,14 @@ Public Class FormMain
 
         Try
             Dim ipAddrFound As IPAddress
-            ' The info box ends up with the reverse name of the last address. Any lookup failure
-            ' clears both boxes, including the addresses shown above.
+            ' The info box ends up with the reverse name of the last address. A lookup failure
+            ' clears it and leaves the addresses, or "Understood.", shown above.
             For Each ipAddrFound In Dns.GetHostEntry(ComputerName).AddressList
                 Console.WriteLine(Dns.GetHostEntry(ipAddrFound).HostName)
                 TextBoxIpHostInfo.Text = Dns.GetHostEntry(ipAddrFound).HostName
             Next
         Catch ex As Exception
             TextBoxIpHostInfo.Text = ""
-            TextBoxIpAddress.Text = ""
         End Try
 
         Me.Refresh()
@@ -292,7 +291,10 @@ Public Class FormMain
 
         ' The image stays on the clipboard as well. The file name carries the time to the second.
         Clipboard.SetImage(img)
-        Clipboard.GetImage.Save(outputFolder & "\" & outputFile, System.Drawing.Imaging.ImageFormat.Png)
+        ' The captured bitmap itself is saved, through a file stream, which takes a "\" path here.
+        Using outputStream As IO.FileStream = IO.File.Create(outputFolder & "\" & outputFile)
+            img.Save(outputStream, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
 
         PictureBoxCamera.Visible = True
         PictureBoxShadow.Visible = CheckBoxOmitShadow.Checked

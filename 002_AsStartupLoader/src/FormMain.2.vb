@@ -84,7 +84,7 @@ Partial Public Class FormMain
     End Sub
 
     ''' <summary>
-    ''' Opens the row's folder as Windows opens a folder, in the file manager.
+    ''' Opens the row's folder in explorer.exe, the file manager.
     ''' </summary>
     Private Sub TextBoxPathName_Click(sender As Object, e As EventArgs) Handles TextBoxPathName1.Click, TextBoxPathName2.Click, TextBoxPathName3.Click, TextBoxPathName4.Click, TextBoxPathName5.Click, TextBoxPathName6.Click, TextBoxPathName7.Click, TextBoxPathName8.Click, TextBoxPathName9.Click
         Dim MyModuleName As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
@@ -92,7 +92,7 @@ Partial Public Class FormMain
 
         If PathName = "" Then Exit Sub
         Try
-            Process.Start(PathName)
+            Process.Start("explorer.exe", """" & PathName & """")
         Catch ex As Exception
             DialogMessage = "モジュール名    " & MyModuleName & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & PathName & " を開けませんでした。"
             MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
