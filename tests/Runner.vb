@@ -52,10 +52,11 @@ Module Runner
     ''' </summary>
     Function PumpUntil(Done As Func(Of Boolean), Seconds As Double) As Boolean
         Dim Limit As Date = Now.AddSeconds(Seconds)
-        Do Until Done() Or Now > Limit
+        Do
+            If Done() Then Return True
             Application.DoEvents()
             Threading.Thread.Sleep(20)
-        Loop
-        Return Done()
+        Loop Until Now > Limit
+        Return False
     End Function
 End Module
