@@ -38,7 +38,7 @@ Module Runner
     ''' </summary>
     Function RunWithSwitches(MethodName As String, Switches As String) As Integer
         Dim Location As String = Assembly.GetExecutingAssembly().Location
-        Dim Info As New ProcessStartInfo("mono", """" & IO.Path.GetDirectoryName(Location) & "\" & IO.Path.GetFileName(Location) & """ " & Switches)
+        Dim Info As New ProcessStartInfo("mono", """" & IO.Path.GetDirectoryName(Location) & "\/" & IO.Path.GetFileName(Location) & """ " & Switches)
         Info.UseShellExecute = False
         Info.EnvironmentVariables("TEST_METHOD") = MethodName
         Using Child As Process = Process.Start(Info)
