@@ -404,8 +404,9 @@ Partial Public Class FormMain
         ButtonClose.Select()
 
         ' Both timers start after every control has been filled, so the start-up pass runs once the
-        ' window is shown. While the settings form shown at start is open, they wait for its ReStart.
-        If Not FormSettingShowFlag Then
+        ' window is shown: after the first load, or after the settings form's ReStart, which the
+        ' settings form shown at start waits for.
+        If Not FormMainReadyFLag And Not FormSettingShowFlag Then
             TimerStartDelay.Enabled = True
             TimerDelayCount.Enabled = True
         End If

@@ -47,7 +47,7 @@ Partial Class FormSetting
         Me.DataGridViewRows.Location = New System.Drawing.Point(12, 12)
         Me.DataGridViewRows.Name = "DataGridViewRows"
         Me.DataGridViewRows.RowHeadersVisible = False
-        Me.DataGridViewRows.Size = New System.Drawing.Size(896, 260)
+        Me.DataGridViewRows.Size = New System.Drawing.Size(676, 260)
         Me.DataGridViewRows.TabIndex = 0
         '
         'ColumnBangou
@@ -61,31 +61,31 @@ Partial Class FormSetting
         '
         Me.ColumnProgramName.HeaderText = "Program name"
         Me.ColumnProgramName.Name = "ColumnProgramName"
-        Me.ColumnProgramName.Width = 150
+        Me.ColumnProgramName.Width = 100
         '
         'ColumnPathName
         '
         Me.ColumnPathName.HeaderText = "Path name"
         Me.ColumnPathName.Name = "ColumnPathName"
-        Me.ColumnPathName.Width = 300
+        Me.ColumnPathName.Width = 220
         '
         'ColumnFileName
         '
         Me.ColumnFileName.HeaderText = "File name"
         Me.ColumnFileName.Name = "ColumnFileName"
-        Me.ColumnFileName.Width = 170
+        Me.ColumnFileName.Width = 120
         '
         'ColumnOption
         '
         Me.ColumnOption.HeaderText = "Option"
         Me.ColumnOption.Name = "ColumnOption"
-        Me.ColumnOption.Width = 150
+        Me.ColumnOption.Width = 110
         '
         'ColumnSecondLater
         '
         Me.ColumnSecondLater.HeaderText = "Second later"
         Me.ColumnSecondLater.Name = "ColumnSecondLater"
-        Me.ColumnSecondLater.Width = 80
+        Me.ColumnSecondLater.Width = 60
         '
         'LabelStartDelayTime
         '
@@ -109,7 +109,7 @@ Partial Class FormSetting
         'ButtonReturn
         '
         Me.ButtonReturn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ButtonReturn.Location = New System.Drawing.Point(782, 282)
+        Me.ButtonReturn.Location = New System.Drawing.Point(562, 282)
         Me.ButtonReturn.Name = "ButtonReturn"
         Me.ButtonReturn.Size = New System.Drawing.Size(60, 30)
         Me.ButtonReturn.TabIndex = 3
@@ -119,7 +119,7 @@ Partial Class FormSetting
         'ButtonReStart
         '
         Me.ButtonReStart.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ButtonReStart.Location = New System.Drawing.Point(848, 282)
+        Me.ButtonReStart.Location = New System.Drawing.Point(628, 282)
         Me.ButtonReStart.Name = "ButtonReStart"
         Me.ButtonReStart.Size = New System.Drawing.Size(60, 30)
         Me.ButtonReStart.TabIndex = 4
@@ -130,7 +130,7 @@ Partial Class FormSetting
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(920, 324)
+        Me.ClientSize = New System.Drawing.Size(700, 324)
         Me.ControlBox = False
         Me.Controls.Add(Me.ButtonReStart)
         Me.Controls.Add(Me.ButtonReturn)

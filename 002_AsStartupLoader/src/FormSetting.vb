@@ -60,6 +60,7 @@ Public Class FormSetting
 
         SettingSave()
         FormSettingShowFlag = False
+        FormMain.FormMainReadyFLag = False
         FormMain.FormMainLoad(CallModule)
         FormMain.WindowState = FormWindowState.Normal
         FormMain.Show()

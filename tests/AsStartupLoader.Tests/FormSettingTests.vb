@@ -17,8 +17,9 @@ Public Class FormSettingTests
 
     <Fact>
     Public Sub Return_KeepsTheEditsAndTheMainWindowShowsThem()
+        SetRow(1, True, "0")
         Form.Show()
-        PumpUntil(Function() Not Form.ButtonCancel.Enabled, 5)
+        Assert.True(PumpUntil(Function() Launched().Length = 1, 10))
         Form.ButtonSetting.PerformClick()
         Dim Setting As FormSetting = AsStartupLoader.My.MyProject.Forms.FormSetting
         Assert.True(Setting.Visible)
@@ -38,6 +39,8 @@ Public Class FormSettingTests
         Assert.Equal("0", Settings.SecondLater2)
         Assert.Equal(7, Settings.StartDelayTime)
         Assert.Equal(310, Settings.FormSetting_Left)
+        PumpUntil(Function() False, 1)
+        Assert.Single(Launched())
     End Sub
 
     <Fact>
