@@ -11,10 +11,12 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Ticks every 100 ms, so SecondCount counts tenths of a second.
+    ''' Ticks every 100 ms, so SecondCount counts tenths of a second. It counts once the start delay
+    ''' is over, when Cancel is disabled, so each row's "Second later" follows the start delay, as
+    ''' the countdown shows it.
     ''' </summary>
     Private Sub TimerDelayCount_Tick(sender As Object, e As EventArgs) Handles TimerDelayCount.Tick
-        SecondCount = SecondCount + 1
+        If Not ButtonCancel.Enabled Then SecondCount = SecondCount + 1
     End Sub
 
     ''' <summary>

@@ -48,16 +48,18 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub StartDelay_CountsDownBeforeTheLaunch()
+    Public Sub StartDelay_CountsDownBeforeEachSecondLater()
         SetRow(1, True, "0")
+        SetRow(2, True, "1")
         Settings.StartDelay = True
         Settings.StartDelayTime = 1
         Dim Shown As Double = UnixNow()
 
         Form.Show()
 
-        Assert.True(PumpUntil(Function() Launched().Length = 1, 10))
+        Assert.True(PumpUntil(Function() Launched().Length = 2, 10))
         Assert.InRange(StartedAt(Launched()(0)) - Shown, 1, 5)
+        Assert.InRange(StartedAt(Launched()(1)) - StartedAt(Launched()(0)), 0.9, 5)
         Assert.Equal("0.0", Form.TextBoxStartDelay.Text)
     End Sub
 
