@@ -125,15 +125,13 @@ Public Class FormMainTests
     End Sub
 
     ''' <summary>
-    ''' Ends the AsBuildGet.exe that the build check started; true when one was running.
+    ''' Waits for the AsBuildGet.exe that the build check started to save its settings at the end
+    ''' of its start, then ends it; true when it got that far.
     ''' </summary>
     Private Shared Function StopAsBuildGet() As Boolean
-        Return PumpUntil(Function()
-                             Using Kill As Process = Process.Start("pkill", "-f AsBuildGet.exe")
-                                 Kill.WaitForExit()
-                                 Return Kill.ExitCode = 0
-                             End Using
-                         End Function, 10)
+        Dim Started As Boolean = PumpUntil(Function() Directory.GetFiles(Environment.GetEnvironmentVariable("HOME") & "/.local/share", "user.config", SearchOption.AllDirectories).Any(Function(Name) Name.Contains("AsBuildGet.exe_")), 20)
+        Process.Start("pkill", "-f AsBuildGet.exe").WaitForExit()
+        Return Started
     End Function
 
     <Fact>
