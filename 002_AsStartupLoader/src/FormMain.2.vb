@@ -21,8 +21,11 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' The first tick after the window is shown runs the start-up pass, which stops this timer.
+    ''' Each pass, after ReStart too, starts from a clean count and no Cancel.
     ''' </summary>
     Private Sub TimerStartDelay_Tick(sender As Object, e As EventArgs) Handles TimerStartDelay.Tick
+        SecondCount = 0
+        CancelFlag = False
         ProcessSyori(ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name)
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class FormMain
     Private WaitFlag9 As Boolean = False
 
     ''' <summary>
-    ''' Counting starts from zero each time the form is created. Nothing here resets it.
+    ''' Counting starts from zero each time the form is created, and again at each start-up pass.
     ''' </summary>
     Private SecondCount As Integer = 0                          '経過秒数
     Private SysInfoPathName As String = ""              'ビルド日時取得

@@ -63,4 +63,47 @@ Public Class FormSettingTests
         Assert.EndsWith(" --restarted", Launched()(0))
         Assert.False(AsStartupLoader.My.MyProject.Forms.FormSetting.Visible)
     End Sub
+
+    ''' <summary>
+    ''' Setting then ReStart, as a user does it from the main window; the Unix time of the click.
+    ''' </summary>
+    Private Function ReStartFromTheMainWindow() As Double
+        Form.ButtonSetting.PerformClick()
+        Dim Clicked As Double = UnixNow()
+        AsStartupLoader.My.MyProject.Forms.FormSetting.ButtonReStart.PerformClick()
+        Return Clicked
+    End Function
+
+    <Fact>
+    Public Sub ReStart_AfterAFinishedPass_WaitsTheSecondLaterAgain()
+        SetRow(3, True, "2")
+        Form.Show()
+        Assert.True(PumpUntil(Function() Launched().Length = 1, 10))
+
+        Dim Clicked As Double = ReStartFromTheMainWindow()
+
+        Assert.True(PumpUntil(Function() Launched().Length = 2, 10))
+        Assert.InRange(StartedAt(Launched()(1)) - Clicked, 2, 6)
+    End Sub
+
+    <Fact>
+    Public Sub ReStart_AfterACancel_LaunchesOnceTheDelayIsOver()
+        SetRow(3, True, "0")
+        Settings.StartDelay = True
+        Settings.StartDelayTime = 2
+        Dim Clicker As New Timer With {.Interval = 500}
+        AddHandler Clicker.Tick, Sub()
+                                     Clicker.Stop()
+                                     Form.ButtonCancel.PerformClick()
+                                 End Sub
+        Clicker.Start()
+        Form.Show()
+        Assert.True(PumpUntil(Function() Not Form.ButtonCancel.Enabled, 10))
+        Assert.Empty(Launched())
+
+        Dim Clicked As Double = ReStartFromTheMainWindow()
+
+        Assert.True(PumpUntil(Function() Launched().Length = 1, 10))
+        Assert.InRange(StartedAt(Launched()(0)) - Clicked, 2, 6)
+    End Sub
 End Class
