@@ -65,17 +65,7 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub Cancel_DuringTheStartDelay_LaunchesNothing()
-        SetRow(1, True, "0")
-        Settings.StartDelay = True
-        Settings.StartDelayTime = 3
-        Dim Clicker As New Timer With {.Interval = 500}
-        AddHandler Clicker.Tick, Sub() Form.ButtonCancel.PerformClick()
-        Clicker.Start()
-
-        Form.Show()
-
-        Assert.True(PumpUntil(Function() Not Form.ButtonCancel.Enabled, 10))
-        Clicker.Dispose()
+        Assert.True(ShowAndCancelTheStartDelay(1, 3))
         PumpUntil(Function() False, 1)
         Assert.Empty(Launched())
         Assert.NotEqual("0.0", Form.TextBoxStartDelay.Text)

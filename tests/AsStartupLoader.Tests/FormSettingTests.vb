@@ -88,17 +88,7 @@ Public Class FormSettingTests
 
     <Fact>
     Public Sub ReStart_AfterACancel_LaunchesOnceTheDelayIsOver()
-        SetRow(3, True, "0")
-        Settings.StartDelay = True
-        Settings.StartDelayTime = 2
-        Dim Clicker As New Timer With {.Interval = 500}
-        AddHandler Clicker.Tick, Sub()
-                                     Clicker.Stop()
-                                     Form.ButtonCancel.PerformClick()
-                                 End Sub
-        Clicker.Start()
-        Form.Show()
-        Assert.True(PumpUntil(Function() Not Form.ButtonCancel.Enabled, 10))
+        Assert.True(ShowAndCancelTheStartDelay(3, 2))
         Assert.Empty(Launched())
 
         Dim Clicked As Double = ReStartFromTheMainWindow()

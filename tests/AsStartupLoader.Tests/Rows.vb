@@ -41,6 +41,24 @@ Public MustInherit Class Rows
     End Sub
 
     ''' <summary>
+    ''' Shows the window with row N a start-up row behind a start delay, clicks Cancel half a
+    ''' second in, and waits for the pass to end; true when it ended.
+    ''' </summary>
+    Protected Function ShowAndCancelTheStartDelay(Bangou As Integer, StartDelayTime As Integer) As Boolean
+        SetRow(Bangou, True, "0")
+        Settings.StartDelay = True
+        Settings.StartDelayTime = StartDelayTime
+        Dim Clicker As New Timer With {.Interval = 500}
+        AddHandler Clicker.Tick, Sub()
+                                     Clicker.Dispose()
+                                     Form.ButtonCancel.PerformClick()
+                                 End Sub
+        Clicker.Start()
+        Form.Show()
+        Return PumpUntil(Function() Not Form.ButtonCancel.Enabled, 10)
+    End Function
+
+    ''' <summary>
     ''' Each launch of job.sh: the Unix time it started, then its arguments.
     ''' </summary>
     Protected Function Launched() As String()
