@@ -34,11 +34,19 @@ Module Runner
 
     ''' <summary>
     ''' Runs MethodName ("Class.Method") in this exe started again with the switches, as the
-    ''' Windows host starts a program, and returns its exit code: 0 when it passed.
+    ''' Windows host starts a program, and returns its exit code: 0 when it passed. With a BareName,
+    ''' a copy of this exe by that name, in a folder of that name, is started there by the bare name;
+    ''' Mono hands it its full path, which holds no "\" and no ".".
     ''' </summary>
-    Function RunWithSwitches(MethodName As String, Switches As String) As Integer
+    Function RunWithSwitches(MethodName As String, Switches As String, Optional BareName As String = "") As Integer
         Dim Location As String = Assembly.GetExecutingAssembly().Location
         Dim Info As New ProcessStartInfo("mono", """" & IO.Path.GetDirectoryName(Location) & "\/" & IO.Path.GetFileName(Location) & """ " & Switches)
+        If BareName <> "" Then
+            Info.WorkingDirectory = IO.Directory.CreateDirectory(IO.Path.GetTempPath() & BareName).FullName
+            IO.File.Copy(Location, Info.WorkingDirectory & "/" & BareName, True)
+            Info.Arguments = BareName & " " & Switches
+            Info.EnvironmentVariables("MONO_PATH") = IO.Path.GetDirectoryName(Location)
+        End If
         Info.UseShellExecute = False
         Info.EnvironmentVariables("TEST_METHOD") = MethodName
         Using Child As Process = Process.Start(Info)

@@ -57,6 +57,7 @@ Public Class FormMain
             For Each ipAddrFound In Dns.GetHostEntry(ComputerName).AddressList
                 Console.WriteLine(Dns.GetHostEntry(ipAddrFound).HostName)
                 TextBoxIpHostInfo.Text = Dns.GetHostEntry(ipAddrFound).HostName
+                FileOut_HostName = TextBoxIpHostInfo.Text
             Next
         Catch ex As Exception
             TextBoxIpHostInfo.Text = ""
@@ -153,9 +154,9 @@ Public Class FormMain
 
         If WindowsVersionValue <> "Acquisition failed." Then
             ' The build is read as five characters starting at position 6. Builds of 22000 or more
-            ' whose text does not start with "Windows 11" are relabelled, and CPU and memory
+            ' whose OS name does not start with "Windows 11" are relabelled, and CPU and memory
             ' checks are turned on.
-            If 22000 <= Mid(TextBoxWindowsVersion.Text, 6, 5) And Strings.Left(TextBoxWindowsVersion.Text, 10) <> "Windows 11" Then
+            If 22000 <= Mid(TextBoxWindowsVersion.Text, 6, 5) And Strings.Left(TextBoxOsName.Text, 10) <> "Windows 11" Then
                 TextBoxOsName.Text = "Windows 10 higher" & Str((AddressWidth)) & "bit"
                 CpumemoryCheckFlag = True
             End If
@@ -275,7 +276,7 @@ Public Class FormMain
         Dim Height As Integer = Me.Height - ShadowOffSet_X
 
         Dim outputFolder As String =
-            System.Environment.GetEnvironmentVariable("UserProfile") & "\DeskTop"
+            Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Dim outputFile As String = ProgramTitle & " " &
             ComputerName & " " & UserName & " " &
             Format(Now(), "yyyyMMdd") & " " &
@@ -284,10 +285,12 @@ Public Class FormMain
 
         Dim g As Graphics = Graphics.FromImage(img)
 
-        ' Keep the form above other windows so CopyFromScreen grabs this form.
+        ' Keep the form above other windows while CopyFromScreen grabs this form.
         Me.TopMost = True
 
         g.CopyFromScreen(New Point(Rect_X, Rect_Y), New Point(0, 0), img.Size)
+        g.Dispose()
+        Me.TopMost = False
 
         ' The image stays on the clipboard as well. The file name carries the time to the second.
         Clipboard.SetImage(img)

@@ -25,7 +25,8 @@ Module ModuleGetCommandPromptVer
         ps.StartInfo.RedirectStandardOutput = True
         ps.StartInfo.RedirectStandardInput = False
         ps.StartInfo.CreateNoWindow = True
-        ps.StartInfo.Arguments = "start /c ver > " & DeskTopFolder & "\WindowsVer.txt"
+        ' The target is quoted, so a desktop path with a space stays one word.
+        ps.StartInfo.Arguments = "start /c ver > """ & DeskTopFolder & "\WindowsVer.txt"""
 
         '            コマンドプロンプトの起動
         ps.Start()
@@ -46,8 +47,13 @@ Module ModuleGetCommandPromptVer
             ' On timeout the value is this message instead of a version, so callers receive it as
             ' text.
             WindowsVersionValue = "Acquisition failed."
+            ps.Dispose()
             Exit Sub
         End If
+
+        ' The file appears as soon as cmd opens it, so cmd's end is awaited before it is read.
+        ps.WaitForExit(2000)
+        ps.Dispose()
 
         Dim sr As New System.IO.StreamReader(DeskTopFolder &
             "\WindowsVer.txt",

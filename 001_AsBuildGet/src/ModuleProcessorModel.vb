@@ -60,7 +60,8 @@ Module ModuleProcessorModel
         ProcessorName = Trim(ProcessorName)
 
         ' 先頭の単語を取得する
-        CpuMaker = Left(ProcessorName, InStr(ProcessorName, " ") - 1)
+        ' A name of one word is all maker, and a missing name gives "".
+        CpuMaker = Left(ProcessorName, InStr(ProcessorName & " ", " ") - 1)
 
         ' 先頭の単語から処理を分ける
         Select Case CpuMaker
@@ -83,7 +84,7 @@ Module ModuleProcessorModel
                 End If
 
                 ' クロック情報
-                If ProcessorCenter <> "" Then
+                If Trim(ProcessorCenter) <> "" Then
                     CpuClock = ProcessorCenter & "MHz"
                 Else
                     CpuClock = "(Unknown)"

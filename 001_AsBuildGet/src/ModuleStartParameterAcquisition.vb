@@ -23,12 +23,15 @@ Module ModuleStartParameterAcquisition
                 Case 0
                     ' 自ファイル名( フルパス )
                     ExecutePathFileName = strParameter
+                    ' A program started by its bare name, as "AsBuildGet", is in the current folder.
+                    If InStr(ExecutePathFileName, "\") = 0 Then ExecutePathFileName = CurDir() & "\" & ExecutePathFileName
                     ' 自ファイルパス
                     ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
                     ' 自ファイル名( フルパス )から自ファイル名を取り出す
                     ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
                     ' 自ファイル名から拡張子を除く
-                    ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                    ExecuteBaseName = ExecuteFileName
+                    If InStrRev(ExecuteFileName, ".") <> 0 Then ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
 
                     ' ヘルプメッセージ
                     HelpMessage = "ビルド情報を表示します。" + vbCrLf +

@@ -19,6 +19,7 @@ Public Class FormMainTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
     End Sub
 
     Private Sub CallHandler(Name As String)
@@ -84,11 +85,10 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub Camera_SavesTheFormAsPngOnTheDesktop_WithoutTheShadowEdges()
-        Dim DeskTop As String = Environment.GetEnvironmentVariable("UserProfile") & "/DeskTop"
+        ' A desktop folder that is not in the user's profile.
+        Dim DeskTop As String = Directory.CreateDirectory(Path.GetTempPath() & Path.GetRandomFileName()).FullName
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", DeskTop)
         Dim Pattern As String = "SystemInformation2 " & ComputerName & " " & UserName & " " & Format(Now, "yyyyMMdd") & " *.png"
-        For Each Old As String In Directory.GetFiles(DeskTop, Pattern)
-            File.Delete(Old)
-        Next
         Form.Show()
         Form.CheckBoxOmitShadow.Checked = True
         PumpUntil(Function() False, 0.5)

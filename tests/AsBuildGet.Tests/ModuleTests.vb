@@ -57,6 +57,16 @@ Public Class ModuleTests
         Assert.Equal("10.0.22000.2538", WindowsVersionValue)
         Assert.False(File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "/WindowsVer.txt"))
 
+        ' A desktop folder whose path holds a space.
+        Environment.SetEnvironmentVariable("WINDOWS_VERSION", "10.0.22621.2428")
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Directory.CreateDirectory(Path.GetTempPath() & Path.GetRandomFileName() & "/My Desktop").FullName)
+        Try
+            GetCommandPromptVer("test")
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+        End Try
+        Assert.Equal("10.0.22621.2428", WindowsVersionValue)
+
         Environment.SetEnvironmentVariable("ComSpec", "/bin/true")
         Try
             GetCommandPromptVer("test")
@@ -70,6 +80,17 @@ Public Class ModuleTests
     Public Sub Switches_ResetThePositionAndTurnOnTheLog()
         Assert.Equal(0, RunWithSwitches("ModuleTests.ReadSwitches", "/F /LogOut /Unknown"))
         Assert.Equal(0, RunWithSwitches("ModuleTests.ReadSwitchesInOtherCase", "/formpositionreset /logout"))
+        Assert.Equal(0, RunWithSwitches("ModuleTests.ReadBareName", "", "AsBuildGetTests"))
+    End Sub
+
+    ''' <summary>
+    ''' Run by Switches_... started by the bare name "AsBuildGetTests": no "\" and no ".".
+    ''' </summary>
+    Public Sub ReadBareName()
+        Initialize("ModuleTests.ReadBareName")
+
+        Assert.Equal(CurDir(), ExecutePathName)
+        Assert.EndsWith("/AsBuildGetTests", ExecuteBaseName)
     End Sub
 
     ''' <summary>
