@@ -475,15 +475,17 @@ Partial Public Class FormMain
                     My.Settings.Item("FormSetting_EndFlag") = True
                     ButtonSetting.PerformClick()
 
-                    ' The result is not read here, so OK and Cancel both carry on.
-                    MessageBox.Show("設定されているパスが見つかりません。" & vbCrLf & vbCrLf &
+                    ' As for a missing file, Cancel stops the whole program at once with End.
+                    If DialogResult.Cancel = MessageBox.Show("設定されているパスが見つかりません。" & vbCrLf & vbCrLf &
                                      "設定項目" & "  " & "PathName" & Bangou & vbCrLf & vbCrLf &
                                      "設定値" & "      " & FuncFolderResolution(ThisMethodName, PathName, "", 20, 2) & vbCrLf & vbCrLf &
                                      "表示されているフォームで修正してください。" _
                                      , ModuleInitialize.DialogTitle _
                                      , MessageBoxButtons.OKCancel _
                                      , MessageBoxIcon.Information _
-                                     , MessageBoxDefaultButton.Button1)
+                                     , MessageBoxDefaultButton.Button1) Then
+                        End
+                    End If
                 End If
             End If
         End If

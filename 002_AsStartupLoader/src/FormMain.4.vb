@@ -309,9 +309,9 @@ Partial Public Class FormMain
                         WaitFlag1 = False
                     Else
                         ' This shows the start delay still left plus the slot's own delay: 3000 ms
-                        ' left and a delay of 2 give (3000 + 2000) / 1000 = "5.0". CType throws on
-                        ' text that is not a number.
-                        LabelWaiting1.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater1.Text, Double) * 1000))) / 1000, "#0.0")
+                        ' left and a delay of 2 give (3000 + 2000) / 1000 = "5.0". Val reads text
+                        ' that is not a number as 0.
+                        LabelWaiting1.Text = Format((DelayStart + (Val(TextBoxSecondLater1.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup2.Checked Then
@@ -324,7 +324,7 @@ Partial Public Class FormMain
                         CheckBoxStartup2.Checked = False
                         WaitFlag2 = False
                     Else
-                        LabelWaiting2.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater2.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting2.Text = Format((DelayStart + (Val(TextBoxSecondLater2.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup3.Checked Then
@@ -337,7 +337,7 @@ Partial Public Class FormMain
                         CheckBoxStartup3.Checked = False
                         WaitFlag3 = False
                     Else
-                        LabelWaiting3.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater3.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting3.Text = Format((DelayStart + (Val(TextBoxSecondLater3.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup4.Checked Then
@@ -350,7 +350,7 @@ Partial Public Class FormMain
                         CheckBoxStartup4.Checked = False
                         WaitFlag4 = False
                     Else
-                        LabelWaiting4.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater4.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting4.Text = Format((DelayStart + (Val(TextBoxSecondLater4.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup5.Checked Then
@@ -363,7 +363,7 @@ Partial Public Class FormMain
                         CheckBoxStartup5.Checked = False
                         WaitFlag5 = False
                     Else
-                        LabelWaiting5.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater5.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting5.Text = Format((DelayStart + (Val(TextBoxSecondLater5.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup6.Checked Then
@@ -376,7 +376,7 @@ Partial Public Class FormMain
                         CheckBoxStartup6.Checked = False
                         WaitFlag6 = False
                     Else
-                        LabelWaiting6.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater6.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting6.Text = Format((DelayStart + (Val(TextBoxSecondLater6.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup7.Checked Then
@@ -389,7 +389,7 @@ Partial Public Class FormMain
                         CheckBoxStartup7.Checked = False
                         WaitFlag7 = False
                     Else
-                        LabelWaiting7.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater7.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting7.Text = Format((DelayStart + (Val(TextBoxSecondLater7.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup8.Checked Then
@@ -402,7 +402,7 @@ Partial Public Class FormMain
                         CheckBoxStartup8.Checked = False
                         WaitFlag8 = False
                     Else
-                        LabelWaiting8.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater8.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting8.Text = Format((DelayStart + (Val(TextBoxSecondLater8.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
                 If CheckBoxStartup9.Checked Then
@@ -415,7 +415,7 @@ Partial Public Class FormMain
                         CheckBoxStartup9.Checked = False
                         WaitFlag9 = False
                     Else
-                        LabelWaiting9.Text = Format((DelayStart + (Val(CType(TextBoxSecondLater9.Text, Double) * 1000))) / 1000, "#0.0")
+                        LabelWaiting9.Text = Format((DelayStart + (Val(TextBoxSecondLater9.Text) * 1000)) / 1000, "#0.0")
                     End If
                 End If
 
@@ -472,9 +472,9 @@ Partial Public Class FormMain
                     ButtonRun1.PerformClick()
                 Else
                     ' This shows the remaining time in seconds: a delay of 2.5 with SecondCount 10
-                    ' shows (2500 - 1000) / 1000 = "1.5". Unlike Val above, CType throws on
-                    ' non-numeric text.
-                    LabelWaiting1.Text = Format((Val(CType(TextBoxSecondLater1.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    ' shows (2500 - 1000) / 1000 = "1.5". As above, Val reads non-numeric text
+                    ' as 0.
+                    LabelWaiting1.Text = Format((Val(TextBoxSecondLater1.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -484,7 +484,7 @@ Partial Public Class FormMain
                     LabelWaiting2.Hide()
                     ButtonRun2.PerformClick()
                 Else
-                    LabelWaiting2.Text = Format((Val(CType(TextBoxSecondLater2.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting2.Text = Format((Val(TextBoxSecondLater2.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -494,7 +494,7 @@ Partial Public Class FormMain
                     LabelWaiting3.Hide()
                     ButtonRun3.PerformClick()
                 Else
-                    LabelWaiting3.Text = Format((Val(CType(TextBoxSecondLater3.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting3.Text = Format((Val(TextBoxSecondLater3.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -504,7 +504,7 @@ Partial Public Class FormMain
                     LabelWaiting4.Hide()
                     ButtonRun4.PerformClick()
                 Else
-                    LabelWaiting4.Text = Format((Val(CType(TextBoxSecondLater4.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting4.Text = Format((Val(TextBoxSecondLater4.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -514,7 +514,7 @@ Partial Public Class FormMain
                     LabelWaiting5.Hide()
                     ButtonRun5.PerformClick()
                 Else
-                    LabelWaiting5.Text = Format((Val(CType(TextBoxSecondLater5.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting5.Text = Format((Val(TextBoxSecondLater5.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -524,7 +524,7 @@ Partial Public Class FormMain
                     LabelWaiting6.Hide()
                     ButtonRun6.PerformClick()
                 Else
-                    LabelWaiting6.Text = Format((Val(CType(TextBoxSecondLater6.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting6.Text = Format((Val(TextBoxSecondLater6.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -534,7 +534,7 @@ Partial Public Class FormMain
                     LabelWaiting7.Hide()
                     ButtonRun7.PerformClick()
                 Else
-                    LabelWaiting7.Text = Format((Val(CType(TextBoxSecondLater7.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting7.Text = Format((Val(TextBoxSecondLater7.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -544,7 +544,7 @@ Partial Public Class FormMain
                     LabelWaiting8.Hide()
                     ButtonRun8.PerformClick()
                 Else
-                    LabelWaiting8.Text = Format((Val(CType(TextBoxSecondLater8.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting8.Text = Format((Val(TextBoxSecondLater8.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 
@@ -554,7 +554,7 @@ Partial Public Class FormMain
                     LabelWaiting9.Hide()
                     ButtonRun9.PerformClick()
                 Else
-                    LabelWaiting9.Text = Format((Val(CType(TextBoxSecondLater9.Text, Double) * 1000) - (SecondCount * 100)) / 1000, "#0.0")
+                    LabelWaiting9.Text = Format((Val(TextBoxSecondLater9.Text) * 1000 - (SecondCount * 100)) / 1000, "#0.0")
                 End If
             End If
 

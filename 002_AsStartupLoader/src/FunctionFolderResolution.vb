@@ -38,10 +38,11 @@ Module FunctionFolderResolution
         Dim RoadName As String = TargetPathName
 
         ' For a UNC path the first line is "\\server", and the rest keeps its leading backslash.
+        ' A bare "\\server" is all first line.
         If Left$(RoadName, 2) = "\\" Then
             '先頭がネットワークパスなら
-            FuncFolderResolution = HeadTitle & Left$(RoadName, InStr(3, RoadName, "\") - 1) & vbCrLf
-            RoadName = Right$(RoadName, Len(RoadName) - InStr(3, RoadName, "\") + 1)
+            FuncFolderResolution = HeadTitle & Left$(RoadName, InStr(3, RoadName & "\", "\") - 1) & vbCrLf
+            RoadName = Right$(RoadName, Len(RoadName) - InStr(3, RoadName & "\", "\") + 1)
         ElseIf InStr(4, RoadName, "\") = 0 Then
             'ネットワークではないが、ドライブ名（先頭＝“￥”または”C:"の後の文字列とする）のみ
             FuncFolderResolution = HeadTitle & RoadName & vbCrLf

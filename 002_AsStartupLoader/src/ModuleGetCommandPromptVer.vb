@@ -6,7 +6,8 @@ Module ModuleGetCommandPromptVer
 
     ''' <summary>
     ''' Sets WindowsVersionValue from the output of the cmd "ver" command, which is written to a
-    ''' desktop file. It waits at most 20 x 100 ms, about 2 seconds.
+    ''' desktop file. It waits at most 20 x 100 ms, about 2 seconds, for the file, and as long
+    ''' again for cmd to end.
     ''' </summary>
     Public Sub GetCommandPromptVer(CallModule As String)
         Const WindowsVesrionFileName As String = "WindowsVer.txt"
@@ -21,7 +22,8 @@ Module ModuleGetCommandPromptVer
         Dim p As System.Diagnostics.Process = New System.Diagnostics.Process()
         With p.StartInfo
             .FileName = Environment.GetEnvironmentVariable("ComSpec")
-            .Arguments = "start /c ver > " & DeskTopPathName & "\" & WindowsVesrionFileName
+            ' The target is quoted, so a desktop path with a space stays one word.
+            .Arguments = "start /c ver > """ & DeskTopPathName & "\" & WindowsVesrionFileName & """"
             .UseShellExecute = False
             .RedirectStandardOutput = True
             .RedirectStandardInput = False
@@ -42,9 +44,14 @@ Module ModuleGetCommandPromptVer
         Loop
         If TimeOutFlag Then
             WindowsVersionValue = "Acquisition failed."
+            p.Dispose()
             ' On timeout, the read and the delete are both skipped.
             GoTo ErrorExit
         End If
+
+        ' The file appears as soon as cmd opens it, so cmd's end is awaited before it is read.
+        p.WaitForExit(2000)
+        p.Dispose()
 
         'デスクトップにWindowsVer.txt を書き出したので再読み込みしてWindowsのバージョンを判定する。
         Dim ReadFileStream As New System.IO.StreamReader(InputFileName,

@@ -54,7 +54,8 @@ Module ModuleLogErrorOut
             DialogMessage = " ■ ModuleNmae = " & CallerName & " LineNoumber = 59" & vbCrLf & ex.Message
 
             'テキストファイルに書き込む
-            LogErrorOut(CallerName, DialogMessage)
+            ' Only once: when that call fails as well, it goes straight on to End.
+            If CallModule <> CallerName Then LogErrorOut(CallerName, DialogMessage)
 
             End
         End Try

@@ -13,11 +13,14 @@ Module ModuleStartParameterAcquisition
             If Cnt = 0 Then
                 '★初期処理==================================================================================
                 ExecutePathFileName = Argument
+                ' A program started by its bare name, as "AsStartupLoader", is in the current folder.
+                If InStr(ExecutePathFileName, "\") = 0 Then ExecutePathFileName = CurDir() & "\" & ExecutePathFileName
                 ' InStrRev is 1-based. "C:\Tools\App.exe" gives "C:\Tools", then "App.exe", then
                 ' "App".
                 ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
                 ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                ExecuteBaseName = ExecuteFileName
+                If InStrRev(ExecuteFileName, ".") <> 0 Then ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
 
                 HelpMessage = "パソコン起動時に登録した処理を実行します。" & vbCrLf &
                               "      一日一回の指定もできます。" & vbCrLf &

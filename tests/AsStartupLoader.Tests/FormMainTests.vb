@@ -51,15 +51,18 @@ Public Class FormMainTests
     Public Sub StartDelay_CountsDownBeforeEachSecondLater()
         SetRow(1, True, "0")
         SetRow(2, True, "1")
+        ' Text that is not a number is read as 0.
+        SetRow(3, True, "x")
         Settings.StartDelay = True
         Settings.StartDelayTime = 1
         Dim Shown As Double = UnixNow()
 
         Form.Show()
 
-        Assert.True(PumpUntil(Function() Launched().Length = 2, 10))
+        Assert.True(PumpUntil(Function() Launched().Length = 3, 10))
         Assert.InRange(StartedAt(Launched()(0)) - Shown, 1, 5)
-        Assert.InRange(StartedAt(Launched()(1)) - StartedAt(Launched()(0)), 0.9, 5)
+        Assert.Single(Launched(), Function(Line) Line.EndsWith(" row3"))
+        Assert.InRange(StartedAt(Launched()(2)) - StartedAt(Launched()(0)), 0.9, 5)
         Assert.Equal("0.0", Form.TextBoxStartDelay.Text)
     End Sub
 

@@ -42,11 +42,32 @@ Public Class ModuleTests
         GetCommandPromptVer("test")
 
         Assert.Equal("10.0.22631.4602", WindowsVersionValue)
+
+        ' A desktop folder whose path holds a space.
+        Environment.SetEnvironmentVariable("WINDOWS_VERSION", "10.0.26100.2605")
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Directory.CreateDirectory(Folder & "/My Desktop").FullName)
+        Try
+            GetCommandPromptVer("test")
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+        End Try
+        Assert.Equal("10.0.26100.2605", WindowsVersionValue)
     End Sub
 
     <Fact>
     Public Sub Switches_ResetEveryFormAndSetTheCursor()
         Assert.Equal(0, RunWithSwitches("ModuleTests.ReadSwitches", "/f /FormSettingShow /LogOut /Admin_CursorName=Aya"))
+        Assert.Equal(0, RunWithSwitches("ModuleTests.ReadBareName", "", "AsStartupLoaderTests"))
+    End Sub
+
+    ''' <summary>
+    ''' Run by Switches_... started by the bare name "AsStartupLoaderTests": no "\" and no ".".
+    ''' </summary>
+    Public Sub ReadBareName()
+        Initialize("ModuleTests.ReadBareName")
+
+        Assert.Equal(CurDir(), ExecutePathName)
+        Assert.EndsWith("/AsStartupLoaderTests", ExecuteBaseName)
     End Sub
 
     ''' <summary>
