@@ -7,7 +7,7 @@ Public Class FormMain
     Private ThisFormName As String = ""
     Private Const WidthNarrow As Integer = 364
     Private Const WidthWide As Integer = 540
-    Private CpumemoryCheckFlag As Boolean = False
+    Private CpuMemoryCheckFlag As Boolean = False
 
     Private Sub ButtonGetIpAddress_Click(sender As Object, e As EventArgs) Handles ButtonGetIpAddress.Click
         Dim CallModule As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
@@ -147,7 +147,7 @@ Public Class FormMain
         GetVersionEx(CallModule)
 
         ' Str(64) gives " 64", which supplies the space before "bit".
-        TextBoxOsName.Text = GetWindowsname & Str((AddressWidth)) & "bit"
+        TextBoxOsName.Text = GetWindowsname & Str(AddressWidth) & "bit"
 
         GetCommandPromptVer(CallModule)
         TextBoxWindowsVersion.Text = WindowsVersionValue
@@ -157,8 +157,8 @@ Public Class FormMain
             ' whose OS name does not start with "Windows 11" are relabelled, and CPU and memory
             ' checks are turned on.
             If 22000 <= Mid(TextBoxWindowsVersion.Text, 6, 5) And Strings.Left(TextBoxOsName.Text, 10) <> "Windows 11" Then
-                TextBoxOsName.Text = "Windows 10 higher" & Str((AddressWidth)) & "bit"
-                CpumemoryCheckFlag = True
+                TextBoxOsName.Text = "Windows 10 higher" & Str(AddressWidth) & "bit"
+                CpuMemoryCheckFlag = True
             End If
 
 
@@ -167,10 +167,10 @@ Public Class FormMain
             Select Case Mid(TextBoxWindowsVersion.Text, 6, 5)
                 Case "22621"
                     TextBoxWindowsVersion.Text = TextBoxWindowsVersion.Text & " (22H2)"
-                    CpumemoryCheckFlag = True
+                    CpuMemoryCheckFlag = True
                 Case "22000"
                     TextBoxWindowsVersion.Text = TextBoxWindowsVersion.Text & " (21H2)"
-                    CpumemoryCheckFlag = True
+                    CpuMemoryCheckFlag = True
                 Case "19045"
                     TextBoxWindowsVersion.Text = TextBoxWindowsVersion.Text & " (22H2)"
                 Case "19044"
@@ -191,8 +191,8 @@ Public Class FormMain
 
         End If
 
-        ProcessorModel(CallModule, CpumemoryCheckFlag)
-        MemorySize(CallModule, CpumemoryCheckFlag)
+        ProcessorModel(CallModule, CpuMemoryCheckFlag)
+        MemorySize(CallModule, CpuMemoryCheckFlag)
         LabelCpuMemory.Text = CpuText & MemoryText
 
         ButtonGetIpAddress.PerformClick()

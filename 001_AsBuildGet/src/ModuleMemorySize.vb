@@ -2,17 +2,17 @@ Imports Microsoft.VisualBasic.Devices
 
 Module ModuleMemorySize
 
-    Public Sub MemorySize(CallModuke As String, MemoryCheckMode As Boolean)
-        Dim Cim As Decimal = My.Computer.Info.TotalPhysicalMemory
+    Public Sub MemorySize(CallModule As String, MemoryCheckMode As Boolean)
+        Dim TotalMemory As Decimal = My.Computer.Info.TotalPhysicalMemory
         ' Bytes to GiB, for example 8589934592 / 1024³ = 8.0.
         Dim TotalV As Decimal =
-            ((Cim / 1024) / 1024) / 1024
-        Dim Cim2 As Decimal = My.Computer.Info.AvailablePhysicalMemory
+            ((TotalMemory / 1024) / 1024) / 1024
+        Dim AvailableMemory As Decimal = My.Computer.Info.AvailablePhysicalMemory
         Dim AvailableV As Decimal =
-            ((Cim2 / 1024) / 1024) / 1024
+            ((AvailableMemory / 1024) / 1024) / 1024
         ' "Used" is derived as total minus available, not read directly.
         Dim UsedV As Decimal =
-            (((Cim - Cim2) / 1024) / 1024) / 1024
+            (((TotalMemory - AvailableMemory) / 1024) / 1024) / 1024
 
         ' Right-aligned to width 8, e.g. "  8.0 GB". The width holds values up to 999.9 GB.
         Dim TotalValue As String = Right("   " &
@@ -34,15 +34,15 @@ Module ModuleMemorySize
         If MemoryCheckMode Then
             ' Total below 3.6 GB or available below 1.0 GB shows a warning, then End stops the
             ' whole application.
-            If Convert.ToDouble(TotalV) < 3.6 Then
+            If TotalV < 3.6 Then
                 DialogMessage = "合計物理メモリ がシステム要件を満たしていません。"
-                DialogAnswer = CInt(MsgBox(DialogMessage, vbExclamation, DialogTitle))
+                DialogAnswer = MsgBox(DialogMessage, vbExclamation, DialogTitle)
                 End
             End If
-            If Convert.ToDouble(AvailableV) < 1.0 Then
+            If AvailableV < 1.0 Then
                 DialogMessage = "利用可能メモリ が少なすぎます。" & vbCrLf & vbCrLf &
                     "    他のアプリを終了させてください。"
-                DialogAnswer = CInt(MsgBox(DialogMessage, vbExclamation, DialogTitle))
+                DialogAnswer = MsgBox(DialogMessage, vbExclamation, DialogTitle)
                 End
             End If
         End If

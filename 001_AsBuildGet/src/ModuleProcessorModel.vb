@@ -14,13 +14,13 @@ Module ModuleProcessorModel
         ' GetValue returns Object; appending a space turns a missing value (Nothing) into " "
         ' instead of failing.
         Dim ProcessorName As Object
-        Dim ProcessorCenter As Object
+        Dim ProcessorMHz As Object
 
         ' プロセッサ名
         ProcessorName = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing) & " "
 
         ' クロック情報
-        ProcessorCenter = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "~MHz", Nothing) & " "
+        ProcessorMHz = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "~MHz", Nothing) & " "
 
         ' 初期化
         CpuMaker = ""
@@ -84,8 +84,8 @@ Module ModuleProcessorModel
                 End If
 
                 ' クロック情報
-                If Trim(ProcessorCenter) <> "" Then
-                    CpuClock = ProcessorCenter & "MHz"
+                If Trim(ProcessorMHz) <> "" Then
+                    CpuClock = ProcessorMHz & "MHz"
                 Else
                     CpuClock = "(Unknown)"
                 End If

@@ -5,10 +5,10 @@ Module ModuleStartParameterAcquisition
     ''' </summary>
     ''' <param name="CallModule">呼び出し元(複数の場合は判別に使う)</param>
     Public Sub StartParameterAcquisition(ByVal CallModule As String)
-        Dim StallModeName As String
+        Dim MethodName As String
 
         ' メソッド名の取得
-        StallModeName = System.Reflection.MethodInfo.GetCurrentMethod().Name
+        MethodName = System.Reflection.MethodInfo.GetCurrentMethod().Name
 
         ' Index 0 of GetCommandLineArgs is the program path; only later entries are user
         ' arguments.
