@@ -332,8 +332,6 @@ Partial Public Class FormMain
             '  フォーム　設定 9 件目未設定の時
             '-------------------------------------------------------------------------------
             Dim n As Integer
-            n = 0
-            '
             n = 9
             ' Count down from row 9 to the highest row that has a file name. The loop stops at the
             ' first non-empty FileName or once n drops below 6, so n always ends between 5 and 8
@@ -406,13 +404,13 @@ Partial Public Class FormMain
         ' Both timers start after every control has been filled, so the start-up pass runs once the
         ' window is shown: after the first load, or after the settings form's ReStart, which the
         ' settings form shown at start waits for.
-        If Not FormMainReadyFLag And Not FormSettingShowFlag Then
+        If Not FormMainReadyFlag And Not FormSettingShowFlag Then
             TimerStartDelay.Enabled = True
             TimerDelayCount.Enabled = True
         End If
 
         ' Set last, only after all settings have been loaded into the controls.
-        FormMainReadyFLag = True
+        FormMainReadyFlag = True
 
     End Sub
 

@@ -63,7 +63,7 @@ Partial Public Class FormMain
                     ButtonRun1.BackColor = Color.Yellow
                 Else
                     ' Pale green marks a slot set to start that already ran today and is skipped.
-                    ButtonRun1.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun1.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -86,7 +86,7 @@ Partial Public Class FormMain
                     LabelWaiting2.Show()
                     ButtonRun2.BackColor = Color.Yellow
                 Else
-                    ButtonRun2.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun2.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -109,7 +109,7 @@ Partial Public Class FormMain
                     LabelWaiting3.Show()
                     ButtonRun3.BackColor = Color.Yellow
                 Else
-                    ButtonRun3.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun3.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -132,7 +132,7 @@ Partial Public Class FormMain
                     LabelWaiting4.Show()
                     ButtonRun4.BackColor = Color.Yellow
                 Else
-                    ButtonRun4.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun4.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -155,7 +155,7 @@ Partial Public Class FormMain
                     LabelWaiting5.Show()
                     ButtonRun5.BackColor = Color.Yellow
                 Else
-                    ButtonRun5.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun5.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -178,7 +178,7 @@ Partial Public Class FormMain
                     LabelWaiting6.Show()
                     ButtonRun6.BackColor = Color.Yellow
                 Else
-                    ButtonRun6.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun6.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -201,7 +201,7 @@ Partial Public Class FormMain
                     LabelWaiting7.Show()
                     ButtonRun7.BackColor = Color.Yellow
                 Else
-                    ButtonRun7.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun7.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -224,7 +224,7 @@ Partial Public Class FormMain
                     LabelWaiting8.Show()
                     ButtonRun8.BackColor = Color.Yellow
                 Else
-                    ButtonRun8.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun8.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -247,7 +247,7 @@ Partial Public Class FormMain
                     LabelWaiting9.Show()
                     ButtonRun9.BackColor = Color.Yellow
                 Else
-                    ButtonRun9.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(240, Byte), Integer))
+                    ButtonRun9.BackColor = Color.FromArgb(240, 255, 240)
                 End If
             End If
         End If
@@ -260,12 +260,12 @@ Partial Public Class FormMain
             ' StartDelayTime is in seconds. The loop counts down in 100 ms steps including 0, so 5
             ' seconds gives 51 steps of at least 100 ms each. CType rounds the Single to the
             ' nearest Integer.
-            Dim DelayMiliSeconds As Single = StartDelayTime * 1000
+            Dim DelayMilliSeconds As Single = StartDelayTime * 1000
             Dim DelaySleepTime As Integer = 100
             Dim DelayStart As Integer = 0
             Dim DelayPrint As String = ""
 
-            For DelayStart = CType(DelayMiliSeconds, Integer) To 0 Step DelaySleepTime * -1
+            For DelayStart = CType(DelayMilliSeconds, Integer) To 0 Step DelaySleepTime * -1
 
                 System.Threading.Thread.Sleep(DelaySleepTime)
                 Application.DoEvents()
@@ -274,7 +274,7 @@ Partial Public Class FormMain
                 ' non-negative number, which Trim removes. The branches below force one decimal
                 ' place: 4500 ms gives "4.5", 500 gives ".5" and becomes "0.5", and 4000 gives "4"
                 ' and becomes "4.0".
-                DelayPrint = Trim(Str((DelayStart) / 1000))
+                DelayPrint = Trim(Str(DelayStart / 1000))
                 If DelayPrint = "0" Then
                     DelayPrint = DelayPrint & ".0"
                 Else
@@ -618,11 +618,11 @@ Partial Public Class FormMain
         If AutoCloseFlag Then
             CheckBoxAutoClose.BackColor = Color.SkyBlue
 
-            Dim DelayMiliSeconds As Single = 3 * 1000
+            Dim DelayMilliSeconds As Single = 3 * 1000
             Dim DelaySleepTime As Integer = 100
             Dim DelayStart As Integer = 0
 
-            For DelayStart = 0 To CType(DelayMiliSeconds, Integer) Step DelaySleepTime
+            For DelayStart = 0 To CType(DelayMilliSeconds, Integer) Step DelaySleepTime
 
                 System.Threading.Thread.Sleep(DelaySleepTime)
                 Application.DoEvents()

@@ -16,7 +16,7 @@ Partial Public Class FormMain
     ''' later.
     ''' </summary>
     Private ThisFormName As String = MyBase.Name               'フォームクラス名(Sub New()時使用のため)
-    Public FormMainReadyFLag As Boolean = False                'FormMain_Shown正常完了フラグ
+    Public FormMainReadyFlag As Boolean = False                'FormMain_Shown正常完了フラグ
 
 
     ''' <summary>

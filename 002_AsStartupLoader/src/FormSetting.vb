@@ -60,7 +60,7 @@ Public Class FormSetting
 
         SettingSave()
         FormSettingShowFlag = False
-        FormMain.FormMainReadyFLag = False
+        FormMain.FormMainReadyFlag = False
         FormMain.FormMainLoad(CallModule)
         FormMain.WindowState = FormWindowState.Normal
         FormMain.Show()

@@ -10,9 +10,9 @@ Module ModuleGetCommandPromptVer
     ''' again for cmd to end.
     ''' </summary>
     Public Sub GetCommandPromptVer(CallModule As String)
-        Const WindowsVesrionFileName As String = "WindowsVer.txt"
+        Const WindowsVersionFileName As String = "WindowsVer.txt"
         Dim DeskTopPathName As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
-        Dim InputFileName As String = DeskTopPathName & "\" & WindowsVesrionFileName
+        Dim InputFileName As String = DeskTopPathName & "\" & WindowsVersionFileName
 
         ' The old file is removed first, so the wait loop cannot pick up a previous run's result.
         If System.IO.File.Exists(InputFileName) Then
@@ -23,7 +23,7 @@ Module ModuleGetCommandPromptVer
         With p.StartInfo
             .FileName = Environment.GetEnvironmentVariable("ComSpec")
             ' The target is quoted, so a desktop path with a space stays one word.
-            .Arguments = "start /c ver > """ & DeskTopPathName & "\" & WindowsVesrionFileName & """"
+            .Arguments = "start /c ver > """ & DeskTopPathName & "\" & WindowsVersionFileName & """"
             .UseShellExecute = False
             .RedirectStandardOutput = True
             .RedirectStandardInput = False
